@@ -140,11 +140,11 @@ Public Interface IConfiguration
     ''' Returns the shares of the different costs in % for the theoretical inital costs
     ''' </summary>
     ''' <returns>
-    ''' Item1 Material share
-    ''' Item2 Basic setting share
-    ''' Item3 Fixation share
-    ''' Item4 Surface share
-    ''' Item5 Processing share
+    ''' Item1 Processing share
+    ''' Item2 Delivery share
+    ''' Item3 Setup share (basic setting and fixation)
+    ''' Item4 Material share
+    ''' Item5 Surface share
     ''' </returns>
     Function GetShares() As (Double, Double, Double, Double, Double)
 End Interface

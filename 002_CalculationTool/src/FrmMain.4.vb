@@ -73,7 +73,7 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub PossiblySetMaterialForCurrentConfiguration()
-        If CbxMaterial.SelectedItem Is Nothing Then Return
+        If CbxMaterial.SelectedItem Is Nothing OrElse BsConfigurations.HasNoCurrent Then Return
 
         ' The combo box holds proxies, and the configuration stores the wrapped material.
         BsConfigurations.Current(Of IConfiguration).Material = DirectCast(CbxMaterial.SelectedItem, MaterialProxy).Material

@@ -22,7 +22,12 @@ Public Class OfferPrinter
 
     Public Sub SetDefaultPrinterSettings()
         PDocOffer.PrinterSettings.PrintToFile = True
-        PDocOffer.PrinterSettings.PrinterName = "Microsoft Print to PDF"
+        Try
+            PDocOffer.PrinterSettings.PrinterName = "Microsoft Print to PDF"
+        Catch ex As NullReferenceException
+            ' Mono with CUPS throws here for a printer it does not know, after taking the name;
+            ' the settings are then invalid, as on Windows without that printer.
+        End Try
 
         ' Without the PDF printer the settings are invalid, the paper size stays untouched and
         ' Print falls back to a PNG file.
