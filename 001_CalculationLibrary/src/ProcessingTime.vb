@@ -8,8 +8,9 @@ Public Class ProcessingTime
     End Sub
 
     ''' <summary>
-    ''' Members are private, so values are readable only through IProcessingTime.
+    ''' Public, so that a grid bound to a list of these finds the columns under Mono too, which
+    ''' reads the properties of the items rather than of the list's interface type.
     ''' </summary>
-    Private Property PieceID As Integer Implements IProcessingTime.PieceID
-    Private Property TimeFactor As Double Implements IProcessingTime.TimeFactor
+    Public Property PieceID As Integer Implements IProcessingTime.PieceID
+    Public Property TimeFactor As Double Implements IProcessingTime.TimeFactor
 End Class

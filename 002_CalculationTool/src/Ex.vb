@@ -1,4 +1,6 @@
+Imports System.ComponentModel
 Imports System.IO
+Imports System.Reflection
 Imports System.Runtime.CompilerServices
 Imports System.Runtime.Serialization.Formatters.Binary
 
@@ -15,6 +17,39 @@ Public Module Ex
         If Source.Current Is Nothing Then Return Nothing
         Return DirectCast(Source.Current, T)
     End Function
+
+    ''' <summary>
+    ''' On Windows a BindingSource raises CurrentItemChanged whenever its list or position changes
+    ''' and whenever a property of the current item is written; Mono's raises it only for items in
+    ''' edit, so the detail lists and the recalculation would not follow. This raises it there in
+    ''' the same cases.
+    ''' </summary>
+    <Extension>
+    Public Sub RaiseCurrentItemChangedAsOnWindows(Source As BindingSource)
+        If Type.GetType("Mono.Runtime") Is Nothing Then Return
+        Dim OnCurrentItemChanged = GetType(BindingManagerBase).GetMethod("OnCurrentItemChanged", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Dim Raise As EventHandler = Sub() OnCurrentItemChanged.Invoke(Source.CurrencyManager, {EventArgs.Empty})
+        Dim Watched As Object = Nothing
+        Dim Changed As EventHandler =
+            Sub()
+                If Source.Current IsNot Watched Then
+                    If Watched IsNot Nothing Then
+                        For Each Item As PropertyDescriptor In TypeDescriptor.GetProperties(Watched)
+                            Item.RemoveValueChanged(Watched, Raise)
+                        Next
+                    End If
+                    Watched = Source.Current
+                    If Watched IsNot Nothing Then
+                        For Each Item As PropertyDescriptor In TypeDescriptor.GetProperties(Watched)
+                            Item.AddValueChanged(Watched, Raise)
+                        Next
+                    End If
+                End If
+                Raise(Source, EventArgs.Empty)
+            End Sub
+        AddHandler Source.PositionChanged, Changed
+        AddHandler Source.ListChanged, Sub(sender, e) Changed(sender, e)
+    End Sub
 
     <Extension>
     Public Function HasNoCurrent(Source As BindingSource) As Boolean

@@ -24,6 +24,14 @@ Partial Public Class FrmMain
     ''' </summary>
     Sub New()
         InitializeComponent()
+        ' Mono drops a DataMember that is set before its DataSource is initialized, as the designer
+        ' does; setting the members again binds the detail lists as on Windows.
+        BsFixationToolsInCurrentConfiguration.DataMember = "FixationToolList"
+        BsProcessingTimeFactors.DataMember = "ProcessingTimeFactorList"
+        BsOffers.DataMember = "OffersList"
+        BsContainer.RaiseCurrentItemChangedAsOnWindows()
+        BsConfigurations.RaiseCurrentItemChangedAsOnWindows()
+        BsFixationToolsInCurrentConfiguration.RaiseCurrentItemChangedAsOnWindows()
     End Sub
 
 #End Region
