@@ -32,6 +32,8 @@ Public Module Ex
         Dim Watched As Object = Nothing
         Dim Changed As EventHandler =
             Sub()
+                ' While Mono swaps the list, the position may still point outside it.
+                If Source.Count > 0 AndAlso (Source.Position < 0 OrElse Source.Position >= Source.Count) Then Return
                 If Source.Current IsNot Watched Then
                     If Watched IsNot Nothing Then
                         For Each Item As PropertyDescriptor In TypeDescriptor.GetProperties(Watched)
@@ -48,7 +50,15 @@ Public Module Ex
                 Raise(Source, EventArgs.Empty)
             End Sub
         AddHandler Source.PositionChanged, Changed
-        AddHandler Source.ListChanged, Sub(sender, e) Changed(sender, e)
+        AddHandler Source.ListChanged,
+            Sub(sender, e)
+                Changed(sender, e)
+                ' A reset current item is shown again in the bound controls, as on Windows.
+                If e.ListChangedType <> ListChangedType.ItemChanged OrElse e.NewIndex <> Source.Position Then Return
+                For Each Item As Binding In Source.CurrencyManager.Bindings
+                    Item.ReadValue()
+                Next
+            End Sub
     End Sub
 
     <Extension>

@@ -32,7 +32,7 @@ Partial Public Class FrmMain
         PossiblyAddFixationToolToCurrentConfiguration()
     End Sub
 
-    Private Sub BtnDeleteSelectedFixationTool_Click(sender As Object, e As EventArgs)
+    Private Sub BtnDeleteSelectedFixationTool_Click(sender As Object, e As EventArgs) Handles BtnDeleteCurrentTool.Click
         PossiblyDeleteSelectedFixationTool()
     End Sub
 

@@ -77,6 +77,7 @@ Partial Public Class FrmMain
 
         ' The combo box holds proxies, and the configuration stores the wrapped material.
         BsConfigurations.Current(Of IConfiguration).Material = DirectCast(CbxMaterial.SelectedItem, MaterialProxy).Material
+        BsConfigurations.ResetCurrentItem()
     End Sub
 
     Private Sub SaveCurrentConfigurationInCurrentContainer()
@@ -102,6 +103,9 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub AddFixationToolToCurrentConfiguration(SelectedFixationTool As IFixationTool)
+        ' The dialog has no current item when no tool was left to offer.
+        If SelectedFixationTool.NotExists Then Return
+
         Dim selectedTool = New FixationToolInConfiguration(SelectedFixationTool, 0, 0)
         BsFixationToolsInCurrentConfiguration.Add(selectedTool)
     End Sub
@@ -161,7 +165,8 @@ Partial Public Class FrmMain
 
     Private Function GetSelectedFixationToolFrom(availableFixationTools As IEnumerable(Of IFixationTool)) As IFixationTool
         Using frm As New FrmAvailableFixationTools()
-            frm.BsFixationTools.DataSource = availableFixationTools
+            ' A list, since Mono's BindingSource fails to copy a query's items.
+            frm.BsFixationTools.DataSource = availableFixationTools.ToList()
             frm.ShowDialog(Me)
 
             ' This returns the list's current item however the dialog was closed.
