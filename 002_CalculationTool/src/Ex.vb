@@ -20,45 +20,45 @@ Public Module Ex
 
     ''' <summary>
     ''' On Windows a BindingSource raises CurrentItemChanged whenever its list or position changes
-    ''' and whenever a property of the current item is written; Mono's raises it only for items in
-    ''' edit, so the detail lists and the recalculation would not follow. This raises it there in
-    ''' the same cases.
+    ''' and whenever a property of the current item is written, and shows the changed item in the
+    ''' bound controls; Mono's does so only for items in edit, so the detail lists, the
+    ''' recalculation and the controls that only show a value would not follow. This does it there
+    ''' in the same cases.
     ''' </summary>
     <Extension>
     Public Sub RaiseCurrentItemChangedAsOnWindows(Source As BindingSource)
         If Type.GetType("Mono.Runtime") Is Nothing Then Return
         Dim OnCurrentItemChanged = GetType(BindingManagerBase).GetMethod("OnCurrentItemChanged", BindingFlags.Instance Or BindingFlags.NonPublic)
-        Dim Raise As EventHandler = Sub() OnCurrentItemChanged.Invoke(Source.CurrencyManager, {EventArgs.Empty})
+        Dim Show = Sub(ShowAlsoInEditableControls As Boolean)
+                       OnCurrentItemChanged.Invoke(Source.CurrencyManager, {EventArgs.Empty})
+                       For Each Item As Binding In Source.CurrencyManager.Bindings
+                           If ShowAlsoInEditableControls OrElse Item.DataSourceUpdateMode = DataSourceUpdateMode.Never Then Item.ReadValue()
+                       Next
+                   End Sub
+        Dim Written As EventHandler = Sub() Show(False)
         Dim Watched As Object = Nothing
-        Dim Changed As EventHandler =
-            Sub()
+        Dim Changed As Action(Of ListChangedEventArgs) =
+            Sub(e)
                 ' While Mono swaps the list, the position may still point outside it.
                 If Source.Count > 0 AndAlso (Source.Position < 0 OrElse Source.Position >= Source.Count) Then Return
                 If Source.Current IsNot Watched Then
                     If Watched IsNot Nothing Then
                         For Each Item As PropertyDescriptor In TypeDescriptor.GetProperties(Watched)
-                            Item.RemoveValueChanged(Watched, Raise)
+                            Item.RemoveValueChanged(Watched, Written)
                         Next
                     End If
                     Watched = Source.Current
                     If Watched IsNot Nothing Then
                         For Each Item As PropertyDescriptor In TypeDescriptor.GetProperties(Watched)
-                            Item.AddValueChanged(Watched, Raise)
+                            Item.AddValueChanged(Watched, Written)
                         Next
                     End If
                 End If
-                Raise(Source, EventArgs.Empty)
+                ' A reset current item is shown again in all bound controls.
+                Show(e IsNot Nothing AndAlso e.ListChangedType = ListChangedType.ItemChanged AndAlso e.NewIndex = Source.Position)
             End Sub
-        AddHandler Source.PositionChanged, Changed
-        AddHandler Source.ListChanged,
-            Sub(sender, e)
-                Changed(sender, e)
-                ' A reset current item is shown again in the bound controls, as on Windows.
-                If e.ListChangedType <> ListChangedType.ItemChanged OrElse e.NewIndex <> Source.Position Then Return
-                For Each Item As Binding In Source.CurrencyManager.Bindings
-                    Item.ReadValue()
-                Next
-            End Sub
+        AddHandler Source.PositionChanged, Sub() Changed(Nothing)
+        AddHandler Source.ListChanged, Sub(sender, e) Changed(e)
     End Sub
 
     <Extension>

@@ -122,10 +122,12 @@ Public Class FrmMainTests
             Assert.Equal(30.ToString("C2"), Window.TxtOwnDeliveryPrice.Text)
             Assert.Equal(30.ToString("C2"), Window.TxtTotalPrice.Text)
 
-            Window.NudFixPriceForDelivery.Value = 12
             Window.RbtnUseForeignDeliveryService.Checked = True
             Assert.True(CurrentConfiguration(Window).UseForeignDeliveryService)
             Assert.False(CurrentConfiguration(Window).UseOwnDeliveryService)
+            Assert.True(Window.NudFixPriceForDelivery.Enabled)
+            Assert.False(Window.NudDistanceInKm.Enabled)
+            Window.NudFixPriceForDelivery.Value = 12
             Assert.Equal(12.ToString("C2"), Window.TxtTotalPrice.Text)
 
             Window.NudItemCount.Value = 4
@@ -141,6 +143,7 @@ Public Class FrmMainTests
         Using Window = OpenMainWindow()
             ShowPage(Window.TpgMaterialAndSurface)
             Window.ChbIncludingMaterial.Checked = True
+            Assert.True(Window.PnlMaterial.Enabled)
             Window.NudLength.Value = 100
             Window.NudWidth.Value = 50
             Window.NudHeight.Value = 20
