@@ -20,15 +20,17 @@ Public Module Ex
 
     ''' <summary>
     ''' On Windows a BindingSource raises CurrentItemChanged whenever its list or position changes
-    ''' and whenever a property of the current item is written, and shows the changed item in the
-    ''' bound controls; Mono's does so only for items in edit, so the detail lists, the
-    ''' recalculation and the controls that only show a value would not follow. This does it there
-    ''' in the same cases.
+    ''' and whenever a property of the current item is written, shows the changed item in the
+    ''' bound controls and keeps a list control on its position when the list is reset. Mono's does
+    ''' the first two only for items in edit and loses the position of a list control, so the
+    ''' detail lists, the recalculation and the controls that only show a value would not follow.
+    ''' This does it there in the same cases.
     ''' </summary>
     <Extension>
-    Public Sub RaiseCurrentItemChangedAsOnWindows(Source As BindingSource)
+    Public Sub NotifyAsOnWindows(Source As BindingSource)
         If Type.GetType("Mono.Runtime") Is Nothing Then Return
         Dim OnCurrentItemChanged = GetType(BindingManagerBase).GetMethod("OnCurrentItemChanged", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Dim OnPositionChanged = GetType(CurrencyManager).GetMethod("OnPositionChanged", BindingFlags.Instance Or BindingFlags.NonPublic)
         Dim Show = Sub(ShowAlsoInEditableControls As Boolean)
                        OnCurrentItemChanged.Invoke(Source.CurrencyManager, {EventArgs.Empty})
                        For Each Item As Binding In Source.CurrencyManager.Bindings
@@ -58,7 +60,11 @@ Public Module Ex
                 Show(e IsNot Nothing AndAlso e.ListChangedType = ListChangedType.ItemChanged AndAlso e.NewIndex = Source.Position)
             End Sub
         AddHandler Source.PositionChanged, Sub() Changed(Nothing)
-        AddHandler Source.ListChanged, Sub(sender, e) Changed(e)
+        AddHandler Source.ListChanged,
+            Sub(sender, e)
+                Changed(e)
+                If e.ListChangedType = ListChangedType.Reset Then OnPositionChanged.Invoke(Source.CurrencyManager, {EventArgs.Empty})
+            End Sub
     End Sub
 
     <Extension>

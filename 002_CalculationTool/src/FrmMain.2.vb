@@ -29,9 +29,10 @@ Partial Public Class FrmMain
         BsFixationToolsInCurrentConfiguration.DataMember = "FixationToolList"
         BsProcessingTimeFactors.DataMember = "ProcessingTimeFactorList"
         BsOffers.DataMember = "OffersList"
-        BsContainer.RaiseCurrentItemChangedAsOnWindows()
-        BsConfigurations.RaiseCurrentItemChangedAsOnWindows()
-        BsFixationToolsInCurrentConfiguration.RaiseCurrentItemChangedAsOnWindows()
+        BsContainer.NotifyAsOnWindows()
+        BsConfigurations.NotifyAsOnWindows()
+        BsFixationToolsInCurrentConfiguration.NotifyAsOnWindows()
+        BsProxyMaterial.NotifyAsOnWindows()
     End Sub
 
 #End Region

@@ -141,7 +141,9 @@ Public Class FrmMainTests
     <Fact>
     Public Sub MaterialEditsAndTheMaterialChoiceAreRecalculatedAtOnce()
         Using Window = OpenMainWindow()
+            ShowPage(Window.TpgConfigurationGeneral)
             ShowPage(Window.TpgMaterialAndSurface)
+            Assert.Equal("Aluminium", Window.CbxMaterial.Text)
             Window.ChbIncludingMaterial.Checked = True
             Assert.True(Window.PnlMaterial.Enabled)
             Window.NudLength.Value = 100
