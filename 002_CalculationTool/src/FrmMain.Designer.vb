@@ -675,7 +675,7 @@ Partial Class FrmMain
         'LblOwnDeliveryPrice
         '
         Me.LblOwnDeliveryPrice.AutoSize = True
-        Me.LblOwnDeliveryPrice.DataBindings.Add(New System.Windows.Forms.Binding("Enabled", Me.BsConfigurations, "UseOwnDeliveryService", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.LblOwnDeliveryPrice.DataBindings.Add(New System.Windows.Forms.Binding("Enabled", Me.BsConfigurations, "UseOwnDeliveryService", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.LblOwnDeliveryPrice.Location = New System.Drawing.Point(278, 173)
         Me.LblOwnDeliveryPrice.Name = "LblOwnDeliveryPrice"
         Me.LblOwnDeliveryPrice.Size = New System.Drawing.Size(100, 13)

@@ -468,15 +468,19 @@ Public Class FrmMainTests
     End Sub
 
     <Fact>
-    Public Sub ThePartnerLabelOpensTheAboutDialog()
+    Public Sub ThePartnerLabelOpensTheAboutDialogAndTheFiguresStay()
         Using Window = OpenMainWindow()
+            ShowPage(Window.TpgConfigurationGeneral)
             Dim Opened As String = Nothing
+            Dim TotalMeanwhile As String = Nothing
             Answering(Sub() GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Window.LblInfoAboutNORSALIX, {EventArgs.Empty}),
                       Sub(Dialog)
                           Opened = Dialog.GetType().Name
+                          TotalMeanwhile = Window.TxtTotalPrice.Text
                           DirectCast(Dialog, FrmAboutNORSALIX).BtnClose.PerformClick()
                       End Sub)
             Assert.Equal("FrmAboutNORSALIX", Opened)
+            Assert.Equal(20.ToString("C2"), TotalMeanwhile)
         End Using
     End Sub
 End Class
