@@ -3,6 +3,7 @@ Imports System.IO
 Imports System.Reflection
 Imports System.Runtime.CompilerServices
 Imports System.Runtime.Serialization.Formatters.Binary
+Imports System.Threading
 
 ''' <summary>
 ''' Small helpers for binding sources, lists and values used throughout the forms.
@@ -63,7 +64,9 @@ Public Module Ex
         AddHandler Source.ListChanged,
             Sub(sender, e)
                 Changed(e)
-                If e.ListChangedType = ListChangedType.Reset Then OnPositionChanged.Invoke(Source.CurrencyManager, {EventArgs.Empty})
+                ' Announced once the caller has settled the position after its reset.
+                If e.ListChangedType <> ListChangedType.Reset Then Return
+                SynchronizationContext.Current.Post(Sub() OnPositionChanged.Invoke(Source.CurrencyManager, {EventArgs.Empty}), Nothing)
             End Sub
     End Sub
 

@@ -91,11 +91,14 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub SetCurrentConfigurationMaterialAsCurrentProxyMaterial()
+        ' Taken before the reset, which under Mono selects the first entry and so hands its
+        ' material to the configuration.
+        Dim Material = BsConfigurations.Current(Of IConfiguration).Material
         BsProxyMaterial.ResetBindings(False)
         For i As Integer = 0 To BsProxyMaterial.Count - 1
             ' Matching is by material name, so a configuration's material selects the list entry
             ' of the same name. With no match the position stays where it was.
-            If BsProxyMaterial.At(Of MaterialProxy)(i).Material.Name = BsConfigurations.Current(Of IConfiguration).Material.Name Then
+            If BsProxyMaterial.At(Of MaterialProxy)(i).Material.Name = Material.Name Then
                 BsProxyMaterial.Position = i
                 Exit For
             End If

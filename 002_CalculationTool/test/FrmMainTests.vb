@@ -455,6 +455,8 @@ Public Class FrmMainTests
                           List.Close()
                       End Sub,
                       Enter("Titan"), Enter("4"))
+            ShowPage(Window.TpgMaterialAndSurface)
+            Window.CbxMaterial.SelectedIndex = 2
             Window.MsiEnd.PerformClick()
         End Using
         Assert.True(IO.File.Exists(IO.Path.Combine(Folder, "Material.lst")))
@@ -464,6 +466,9 @@ Public Class FrmMainTests
         Using Window = OpenMainWindow(Folder)
             Assert.Equal({"Standardkonfiguration", "Default"}, Names(Window.BsConfigurations))
             Assert.Equal({"Aluminium", "Kupfer", "Stahl", "Titan"}, Names(Window.BsProxyMaterial))
+            Assert.Equal("Stahl", CurrentConfiguration(Window).Material.Name)
+            ShowPage(Window.TpgMaterialAndSurface)
+            Assert.Equal("Stahl", Window.CbxMaterial.Text)
         End Using
     End Sub
 
