@@ -1,3 +1,5 @@
+Imports System.Runtime.Serialization
+
 ''' <summary>
 ''' The production data of one part: the client's details, the chosen configuration and the
 ''' offers taken from it. Saved and loaded as a whole.
@@ -10,4 +12,12 @@ Public Class Container
     Public Property FilePath As IO.FileInfo
     Public Property Configuration As IConfiguration
     Public Property OffersList As New List(Of ActualOfferCalculation)
+
+    ''' <summary>
+    ''' Mono's deserialized FileInfo tells the file is missing until it is refreshed.
+    ''' </summary>
+    <OnDeserialized>
+    Private Sub RefreshFilePath(Context As StreamingContext)
+        FilePath?.Refresh()
+    End Sub
 End Class

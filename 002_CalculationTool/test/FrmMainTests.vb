@@ -365,6 +365,14 @@ Public Class FrmMainTests
             Assert.Single(DirectCast(Window.BsContainer.Current, Container).OffersList)
             ShowPage(Window.TpgOffers)
             Assert.Equal(1, Window.DgvOffers.Rows.Count)
+
+            Window.BtnDeleteCurrentOffer.PerformClick()
+            Answering(Sub() Window.MsiSaveContainerData.PerformClick())
+        End Using
+
+        Using Window = OpenMainWindow()
+            Answering(Sub() Window.MsiLoadContainerData.PerformClick(), ChooseFile(Path))
+            Assert.Empty(DirectCast(Window.BsContainer.Current, Container).OffersList)
         End Using
     End Sub
 
