@@ -19,57 +19,6 @@ Public Module Ex
         Return DirectCast(Source.Current, T)
     End Function
 
-    ''' <summary>
-    ''' On Windows a BindingSource raises CurrentItemChanged whenever its list or position changes
-    ''' and whenever a property of the current item is written, shows the changed item in the
-    ''' bound controls and keeps a list control on its position when the list is reset. Mono's does
-    ''' the first two only for items in edit and loses the position of a list control, so the
-    ''' detail lists, the recalculation and the controls that only show a value would not follow.
-    ''' This does it there in the same cases.
-    ''' </summary>
-    <Extension>
-    Public Sub NotifyAsOnWindows(Source As BindingSource)
-        If Type.GetType("Mono.Runtime") Is Nothing Then Return
-        Dim OnCurrentItemChanged = GetType(BindingManagerBase).GetMethod("OnCurrentItemChanged", BindingFlags.Instance Or BindingFlags.NonPublic)
-        Dim OnPositionChanged = GetType(CurrencyManager).GetMethod("OnPositionChanged", BindingFlags.Instance Or BindingFlags.NonPublic)
-        Dim Show = Sub(ShowAlsoInEditableControls As Boolean)
-                       OnCurrentItemChanged.Invoke(Source.CurrencyManager, {EventArgs.Empty})
-                       For Each Item As Binding In Source.CurrencyManager.Bindings
-                           If ShowAlsoInEditableControls OrElse Item.DataSourceUpdateMode = DataSourceUpdateMode.Never Then Item.ReadValue()
-                       Next
-                   End Sub
-        Dim Written As EventHandler = Sub() Show(False)
-        Dim Watched As Object = Nothing
-        Dim Changed As Action(Of ListChangedEventArgs) =
-            Sub(e)
-                ' While Mono swaps the list, the position may still point outside it.
-                If Source.Count > 0 AndAlso (Source.Position < 0 OrElse Source.Position >= Source.Count) Then Return
-                If Source.Current IsNot Watched Then
-                    If Watched IsNot Nothing Then
-                        For Each Item As PropertyDescriptor In TypeDescriptor.GetProperties(Watched)
-                            Item.RemoveValueChanged(Watched, Written)
-                        Next
-                    End If
-                    Watched = Source.Current
-                    If Watched IsNot Nothing Then
-                        For Each Item As PropertyDescriptor In TypeDescriptor.GetProperties(Watched)
-                            Item.AddValueChanged(Watched, Written)
-                        Next
-                    End If
-                End If
-                ' A reset current item is shown again in all bound controls.
-                Show(e IsNot Nothing AndAlso e.ListChangedType = ListChangedType.ItemChanged AndAlso e.NewIndex = Source.Position)
-            End Sub
-        AddHandler Source.PositionChanged, Sub() Changed(Nothing)
-        AddHandler Source.ListChanged,
-            Sub(sender, e)
-                Changed(e)
-                ' Announced once the caller has settled the position after its reset.
-                If e.ListChangedType <> ListChangedType.Reset Then Return
-                SynchronizationContext.Current.Post(Sub() OnPositionChanged.Invoke(Source.CurrencyManager, {EventArgs.Empty}), Nothing)
-            End Sub
-    End Sub
-
     <Extension>
     Public Function HasNoCurrent(Source As BindingSource) As Boolean
         Return Source.Current Is Nothing
@@ -162,5 +111,56 @@ Public Module Ex
     Public Sub DisposeAndNullify(Of T As IDisposable)(ByRef Item As T)
         Item?.Dispose()
         Item = Nothing
+    End Sub
+
+    ''' <summary>
+    ''' On Windows a BindingSource raises CurrentItemChanged whenever its list or position changes
+    ''' and whenever a property of the current item is written, shows the changed item in the
+    ''' bound controls and keeps a list control on its position when the list is reset. Mono's does
+    ''' the first two only for items in edit and loses the position of a list control, so the
+    ''' detail lists, the recalculation and the controls that only show a value would not follow.
+    ''' This does it there in the same cases.
+    ''' </summary>
+    <Extension>
+    Public Sub NotifyAsOnWindows(Source As BindingSource)
+        If Type.GetType("Mono.Runtime") Is Nothing Then Return
+        Dim OnCurrentItemChanged = GetType(BindingManagerBase).GetMethod("OnCurrentItemChanged", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Dim OnPositionChanged = GetType(CurrencyManager).GetMethod("OnPositionChanged", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Dim Show = Sub(ShowAlsoInEditableControls As Boolean)
+                       OnCurrentItemChanged.Invoke(Source.CurrencyManager, {EventArgs.Empty})
+                       For Each Item As Binding In Source.CurrencyManager.Bindings
+                           If ShowAlsoInEditableControls OrElse Item.DataSourceUpdateMode = DataSourceUpdateMode.Never Then Item.ReadValue()
+                       Next
+                   End Sub
+        Dim Written As EventHandler = Sub() Show(False)
+        Dim Watched As Object = Nothing
+        Dim Changed As Action(Of ListChangedEventArgs) =
+            Sub(e)
+                ' While Mono swaps the list, the position may still point outside it.
+                If Source.Count > 0 AndAlso (Source.Position < 0 OrElse Source.Position >= Source.Count) Then Return
+                If Source.Current IsNot Watched Then
+                    If Watched IsNot Nothing Then
+                        For Each Item As PropertyDescriptor In TypeDescriptor.GetProperties(Watched)
+                            Item.RemoveValueChanged(Watched, Written)
+                        Next
+                    End If
+                    Watched = Source.Current
+                    If Watched IsNot Nothing Then
+                        For Each Item As PropertyDescriptor In TypeDescriptor.GetProperties(Watched)
+                            Item.AddValueChanged(Watched, Written)
+                        Next
+                    End If
+                End If
+                ' A reset current item is shown again in all bound controls.
+                Show(e IsNot Nothing AndAlso e.ListChangedType = ListChangedType.ItemChanged AndAlso e.NewIndex = Source.Position)
+            End Sub
+        AddHandler Source.PositionChanged, Sub() Changed(Nothing)
+        AddHandler Source.ListChanged,
+            Sub(sender, e)
+                Changed(e)
+                ' Announced once the caller has settled the position after its reset.
+                If e.ListChangedType <> ListChangedType.Reset Then Return
+                SynchronizationContext.Current.Post(Sub() OnPositionChanged.Invoke(Source.CurrencyManager, {EventArgs.Empty}), Nothing)
+            End Sub
     End Sub
 End Module
