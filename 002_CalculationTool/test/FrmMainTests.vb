@@ -438,6 +438,8 @@ Public Class FrmMainTests
                           Tools = DirectCast(Dialog.BsFixationTools.DataSource, List(Of IFixationTool))
                           TypeInto(Dialog.DgvFixationTools.Rows(8).Cells(1), "7")
                           TypeInto(Dialog.DgvFixationTools.Rows(8).Cells(2), "0,5".Replace(",", Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
+                          TypeInto(Dialog.DgvFixationTools.Rows(1).Cells(1), "zehn")
+                          Dialog.DgvFixationTools.CancelEdit()
                           Dialog.DgvFixationTools.CurrentCell = Dialog.DgvFixationTools.Rows(0).Cells(0)
                           Dialog.BtnDeleteFixationTool.PerformClick()
                           Dialog.Close()
@@ -448,6 +450,34 @@ Public Class FrmMainTests
             Dim Added = Tools.Single(Function(x) x.Name = "Drehfutter")
             Assert.Equal(7, Added.BasicSettingsTimeInMinutesPerTool)
             Assert.Equal(0.5, Added.FixationTimeInMinutesPerTool)
+            Assert.Equal(0, Tools.Single(Function(x) x.Name = "Tisch").BasicSettingsTimeInMinutesPerTool)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DeletingTheLastFixationToolAsksOnce()
+        Using Window = OpenMainWindow()
+            Dim Seen As New List(Of String)
+            Dim Tools As List(Of IFixationTool) = Nothing
+            Dim Delete = Sub(List As Form) DirectCast(List, FrmFixationToolList).BtnDeleteFixationTool.PerformClick()
+            Answering(Sub() Window.MsiEditFixationTools.PerformClick(),
+                      Sub(List)
+                          Tools = DirectCast(DirectCast(List, FrmFixationToolList).BsFixationTools.DataSource, List(Of IFixationTool))
+                          For i = 1 To 8
+                              Delete(List)
+                          Next
+                      End Sub,
+                      Press(DialogResult.No, Seen),
+                      Sub(List) Delete(List),
+                      Press(DialogResult.Yes, Seen),
+                      Sub(List)
+                          DirectCast(List, FrmFixationToolList).BtnAddFixationTool.PerformClick()
+                          Delete(List)
+                          List.Close()
+                      End Sub,
+                      Enter("Drehfutter"))
+            Assert.Equal(2, Seen.Count)
+            Assert.Empty(Tools)
         End Using
     End Sub
 
