@@ -11,7 +11,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
 
     Public Enum LabelOutsidePlotAreaStyle
         Yes
-        No
     End Enum
 
     Public Class ChartArea3DStyle
