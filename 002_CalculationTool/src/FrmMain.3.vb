@@ -318,9 +318,10 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub PossiblySaveContainerDataSilently()
-        ' This may ask for a path first. FilePath is read again on the next line, so a newly
-        ' chosen path is used.
+        ' This may ask for a path first. FilePath is read again below, so a newly chosen path is
+        ' used; a cancelled dialog leaves no file to save to, and nothing is saved.
         PossiblySaveNewContainerData(CurrentContainer.FilePath)
+        If CurrentContainer.FilePath Is Nothing OrElse Not CurrentContainer.FilePath.Exists Then Return
         SaveContainerDataToFile(CurrentContainer.FilePath)
     End Sub
 

@@ -106,7 +106,7 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub AddFixationToolToCurrentConfiguration(SelectedFixationTool As IFixationTool)
-        ' The dialog has no current item when no tool was left to offer.
+        ' Nothing comes back when the dialog was closed or had no tool left to offer.
         If SelectedFixationTool.NotExists Then Return
 
         Dim selectedTool = New FixationToolInConfiguration(SelectedFixationTool, 0, 0)
@@ -170,9 +170,8 @@ Partial Public Class FrmMain
         Using frm As New FrmAvailableFixationTools()
             ' A list, since Mono's BindingSource fails to copy a query's items.
             frm.BsFixationTools.DataSource = availableFixationTools.ToList()
-            frm.ShowDialog(Me)
-
-            ' This returns the list's current item however the dialog was closed.
+            ' Only a tool taken with the button counts; a closed dialog adds none.
+            If frm.ShowDialog(Me) <> DialogResult.OK Then Return Nothing
             Return frm.BsFixationTools.Current(Of IFixationTool)()
         End Using
     End Function
@@ -184,7 +183,7 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub PossiblySaveContainerData()
-        SfdContainerFile.ShowDialog()
+        If SfdContainerFile.ShowDialog() <> DialogResult.OK Then Return
         If SfdContainerFile.FileName.IsEmpty Then Return
 
         CurrentContainer.FilePath = New FileInfo(SfdContainerFile.FileName)

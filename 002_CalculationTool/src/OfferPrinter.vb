@@ -84,11 +84,13 @@ Public Class OfferPrinter
     End Sub
 
     Public Sub PrintAsImage()
-        Dim Bitmap As New Bitmap(830, 1170)
-        Graphics = Graphics.FromImage(Bitmap)
-        Graphics.Clear(Color.White)
-        Print()
-        Bitmap.Save(GetOutputFileName, Imaging.ImageFormat.Png)
+        Using Bitmap As New Bitmap(830, 1170)
+            Graphics = Graphics.FromImage(Bitmap)
+            Graphics.Clear(Color.White)
+            Print()
+            Bitmap.Save(GetOutputFileName, Imaging.ImageFormat.Png)
+            Graphics.Dispose()
+        End Using
     End Sub
 
     Private Sub Print()

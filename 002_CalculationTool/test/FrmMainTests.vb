@@ -165,6 +165,8 @@ Public Class FrmMainTests
         Using Window = OpenMainWindow()
             Dim Offered As New List(Of String)
             ShowPage(Window.TpgSettingsAndFixations)
+            Answering(Sub() Window.BtnAddTool.PerformClick(), Sub(Dialog) Dialog.Close())
+            Assert.Empty(Names(Window.BsFixationToolsInCurrentConfiguration))
             Answering(Sub() Window.BtnAddTool.PerformClick(), Choose("Tisch", Offered))
             Assert.Equal(8, Offered.Count)
             Assert.Equal({"Tisch"}, Names(Window.BsFixationToolsInCurrentConfiguration))
@@ -349,6 +351,9 @@ Public Class FrmMainTests
             Assert.True(IO.File.Exists(Path))
 
             Window.TxtClientName.Text = "Beispiel AG"
+            Dim Saved = IO.File.ReadAllBytes(Path)
+            Answering(Sub() Window.MsiSaveContainerDataAs.PerformClick(), Sub(Dialog) Dialog.Close())
+            Assert.Equal(Saved, IO.File.ReadAllBytes(Path))
             Answering(Sub() Window.MsiSaveContainerData.PerformClick())
         End Using
 
@@ -371,6 +376,7 @@ Public Class FrmMainTests
         End Using
 
         Using Window = OpenMainWindow()
+            Answering(Sub() Window.MsiSaveContainerData.PerformClick(), Sub(Dialog) Dialog.Close())
             Answering(Sub() Window.MsiLoadContainerData.PerformClick(), ChooseFile(Path))
             Assert.Empty(DirectCast(Window.BsContainer.Current, Container).OffersList)
         End Using
