@@ -66,7 +66,7 @@ Partial Class FrmMain
     Friend WithEvents LblFixPriceForDelivery As Label
     Friend WithEvents TxtEstimatedTotalProcessTimeInHours As TextBox
     Friend WithEvents TxtEstimatedProcessTimePerItemInMinutes As TextBox
-    Friend WithEvents LblEstimatedTotalProcessTimePerInHours As Label
+    Friend WithEvents LblEstimatedTotalProcessTimeInHours As Label
     Friend WithEvents LblEstimatedProcessTimePerItemInMinutes As Label
     Friend WithEvents NudItemCount As NumericUpDown
     Friend WithEvents LblItemCount As Label

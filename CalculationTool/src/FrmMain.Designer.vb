@@ -62,7 +62,7 @@ Partial Class FrmMain
         Me.LblFixPriceForDelivery = New System.Windows.Forms.Label()
         Me.TxtEstimatedTotalProcessTimeInHours = New System.Windows.Forms.TextBox()
         Me.TxtEstimatedProcessTimePerItemInMinutes = New System.Windows.Forms.TextBox()
-        Me.LblEstimatedTotalProcessTimePerInHours = New System.Windows.Forms.Label()
+        Me.LblEstimatedTotalProcessTimeInHours = New System.Windows.Forms.Label()
         Me.LblEstimatedProcessTimePerItemInMinutes = New System.Windows.Forms.Label()
         Me.NudItemCount = New System.Windows.Forms.NumericUpDown()
         Me.LblItemCount = New System.Windows.Forms.Label()
@@ -134,9 +134,9 @@ Partial Class FrmMain
         Me.NudTimeInMinutesForFirstPreparations = New System.Windows.Forms.NumericUpDown()
         Me.LblTimeInMinutesForFirstPreparations = New System.Windows.Forms.Label()
         Me.TpgToolTimes = New System.Windows.Forms.TabPage()
-        Me.NudPricePerStandardTool = New System.Windows.Forms.NumericUpDown()
+        Me.NudSettingTimePerStandardTool = New System.Windows.Forms.NumericUpDown()
         Me.LblSettingTimePerStandardTool = New System.Windows.Forms.Label()
-        Me.NudPricePerSpecialTool = New System.Windows.Forms.NumericUpDown()
+        Me.NudSettingTimePerSpecialTool = New System.Windows.Forms.NumericUpDown()
         Me.LblSettingTimePerSpecialTool = New System.Windows.Forms.Label()
         Me.TpgProcessingTimeFactors = New System.Windows.Forms.TabPage()
         Me.SpcProcessingTimeFactorContainer = New System.Windows.Forms.SplitContainer()
@@ -241,8 +241,8 @@ Partial Class FrmMain
         CType(Me.BsFixationToolsInCurrentConfiguration, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.NudTimeInMinutesForFirstPreparations, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TpgToolTimes.SuspendLayout()
-        CType(Me.NudPricePerStandardTool, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.NudPricePerSpecialTool, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NudSettingTimePerStandardTool, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NudSettingTimePerSpecialTool, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TpgProcessingTimeFactors.SuspendLayout()
         CType(Me.SpcProcessingTimeFactorContainer, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SpcProcessingTimeFactorContainer.Panel1.SuspendLayout()
@@ -562,7 +562,7 @@ Partial Class FrmMain
         Me.TpgConfigurationGeneral.Controls.Add(Me.LblFixPriceForDelivery)
         Me.TpgConfigurationGeneral.Controls.Add(Me.TxtEstimatedTotalProcessTimeInHours)
         Me.TpgConfigurationGeneral.Controls.Add(Me.TxtEstimatedProcessTimePerItemInMinutes)
-        Me.TpgConfigurationGeneral.Controls.Add(Me.LblEstimatedTotalProcessTimePerInHours)
+        Me.TpgConfigurationGeneral.Controls.Add(Me.LblEstimatedTotalProcessTimeInHours)
         Me.TpgConfigurationGeneral.Controls.Add(Me.LblEstimatedProcessTimePerItemInMinutes)
         Me.TpgConfigurationGeneral.Controls.Add(Me.NudItemCount)
         Me.TpgConfigurationGeneral.Controls.Add(Me.LblItemCount)
@@ -720,14 +720,14 @@ Partial Class FrmMain
         Me.TxtEstimatedProcessTimePerItemInMinutes.TabIndex = 54
         Me.TxtEstimatedProcessTimePerItemInMinutes.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'LblEstimatedTotalProcessTimePerInHours
+        'LblEstimatedTotalProcessTimeInHours
         '
-        Me.LblEstimatedTotalProcessTimePerInHours.AutoSize = True
-        Me.LblEstimatedTotalProcessTimePerInHours.Location = New System.Drawing.Point(11, 119)
-        Me.LblEstimatedTotalProcessTimePerInHours.Name = "LblEstimatedTotalProcessTimePerInHours"
-        Me.LblEstimatedTotalProcessTimePerInHours.Size = New System.Drawing.Size(92, 13)
-        Me.LblEstimatedTotalProcessTimePerInHours.TabIndex = 53
-        Me.LblEstimatedTotalProcessTimePerInHours.Text = "Sollzeit gesamt [h]"
+        Me.LblEstimatedTotalProcessTimeInHours.AutoSize = True
+        Me.LblEstimatedTotalProcessTimeInHours.Location = New System.Drawing.Point(11, 119)
+        Me.LblEstimatedTotalProcessTimeInHours.Name = "LblEstimatedTotalProcessTimeInHours"
+        Me.LblEstimatedTotalProcessTimeInHours.Size = New System.Drawing.Size(92, 13)
+        Me.LblEstimatedTotalProcessTimeInHours.TabIndex = 53
+        Me.LblEstimatedTotalProcessTimeInHours.Text = "Sollzeit gesamt [h]"
         '
         'LblEstimatedProcessTimePerItemInMinutes
         '
@@ -1473,9 +1473,9 @@ Partial Class FrmMain
         '
         'TpgToolTimes
         '
-        Me.TpgToolTimes.Controls.Add(Me.NudPricePerStandardTool)
+        Me.TpgToolTimes.Controls.Add(Me.NudSettingTimePerStandardTool)
         Me.TpgToolTimes.Controls.Add(Me.LblSettingTimePerStandardTool)
-        Me.TpgToolTimes.Controls.Add(Me.NudPricePerSpecialTool)
+        Me.TpgToolTimes.Controls.Add(Me.NudSettingTimePerSpecialTool)
         Me.TpgToolTimes.Controls.Add(Me.LblSettingTimePerSpecialTool)
         Me.TpgToolTimes.ImageIndex = 6
         Me.TpgToolTimes.Location = New System.Drawing.Point(4, 39)
@@ -1486,15 +1486,15 @@ Partial Class FrmMain
         Me.TpgToolTimes.ToolTipText = "Rüstzeiten"
         Me.TpgToolTimes.UseVisualStyleBackColor = True
         '
-        'NudPricePerStandardTool
+        'NudSettingTimePerStandardTool
         '
-        Me.NudPricePerStandardTool.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.BsConfigurations, "StandardToolsTime", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.NudPricePerStandardTool.DecimalPlaces = 2
-        Me.NudPricePerStandardTool.Location = New System.Drawing.Point(183, 40)
-        Me.NudPricePerStandardTool.Name = "NudPricePerStandardTool"
-        Me.NudPricePerStandardTool.Size = New System.Drawing.Size(54, 20)
-        Me.NudPricePerStandardTool.TabIndex = 66
-        Me.NudPricePerStandardTool.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NudSettingTimePerStandardTool.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.BsConfigurations, "StandardToolsTime", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NudSettingTimePerStandardTool.DecimalPlaces = 2
+        Me.NudSettingTimePerStandardTool.Location = New System.Drawing.Point(183, 40)
+        Me.NudSettingTimePerStandardTool.Name = "NudSettingTimePerStandardTool"
+        Me.NudSettingTimePerStandardTool.Size = New System.Drawing.Size(54, 20)
+        Me.NudSettingTimePerStandardTool.TabIndex = 66
+        Me.NudSettingTimePerStandardTool.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'LblSettingTimePerStandardTool
         '
@@ -1505,15 +1505,15 @@ Partial Class FrmMain
         Me.LblSettingTimePerStandardTool.TabIndex = 65
         Me.LblSettingTimePerStandardTool.Text = "Rüstzeit pro Standardwerkzeug"
         '
-        'NudPricePerSpecialTool
+        'NudSettingTimePerSpecialTool
         '
-        Me.NudPricePerSpecialTool.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.BsConfigurations, "SpecialToolsTime", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.NudPricePerSpecialTool.DecimalPlaces = 2
-        Me.NudPricePerSpecialTool.Location = New System.Drawing.Point(183, 66)
-        Me.NudPricePerSpecialTool.Name = "NudPricePerSpecialTool"
-        Me.NudPricePerSpecialTool.Size = New System.Drawing.Size(54, 20)
-        Me.NudPricePerSpecialTool.TabIndex = 64
-        Me.NudPricePerSpecialTool.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NudSettingTimePerSpecialTool.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.BsConfigurations, "SpecialToolsTime", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NudSettingTimePerSpecialTool.DecimalPlaces = 2
+        Me.NudSettingTimePerSpecialTool.Location = New System.Drawing.Point(183, 66)
+        Me.NudSettingTimePerSpecialTool.Name = "NudSettingTimePerSpecialTool"
+        Me.NudSettingTimePerSpecialTool.Size = New System.Drawing.Size(54, 20)
+        Me.NudSettingTimePerSpecialTool.TabIndex = 64
+        Me.NudSettingTimePerSpecialTool.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'LblSettingTimePerSpecialTool
         '
@@ -2156,8 +2156,8 @@ Partial Class FrmMain
         CType(Me.NudTimeInMinutesForFirstPreparations, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TpgToolTimes.ResumeLayout(False)
         Me.TpgToolTimes.PerformLayout()
-        CType(Me.NudPricePerStandardTool, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.NudPricePerSpecialTool, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NudSettingTimePerStandardTool, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NudSettingTimePerSpecialTool, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TpgProcessingTimeFactors.ResumeLayout(False)
         Me.SpcProcessingTimeFactorContainer.Panel1.ResumeLayout(False)
         Me.SpcProcessingTimeFactorContainer.Panel2.ResumeLayout(False)

@@ -24,7 +24,7 @@ Partial Public Class FrmMain
         PossiblyAddCalculationToFinalOffer()
     End Sub
 
-    Private Sub BtnPrintOffers_Click(sender As Object, e As EventArgs) Handles BtnCreateOutputFile.Click
+    Private Sub BtnCreateOutputFile_Click(sender As Object, e As EventArgs) Handles BtnCreateOutputFile.Click
         PrintAndPossiblyShowDocument()
     End Sub
 
@@ -32,7 +32,7 @@ Partial Public Class FrmMain
         PossiblyAddFixationToolToCurrentConfiguration()
     End Sub
 
-    Private Sub BtnDeleteSelectedFixationTool_Click(sender As Object, e As EventArgs) Handles BtnDeleteCurrentTool.Click
+    Private Sub BtnDeleteCurrentTool_Click(sender As Object, e As EventArgs) Handles BtnDeleteCurrentTool.Click
         PossiblyDeleteSelectedFixationTool()
     End Sub
 

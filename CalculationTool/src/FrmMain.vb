@@ -25,9 +25,9 @@ Partial Public Class FrmMain
     Friend WithEvents ColProcessingTimeFactor As DataGridViewTextBoxColumn
     Friend WithEvents ImgLstTabIcons As ImageList
     Friend WithEvents TpgToolTimes As TabPage
-    Friend WithEvents NudPricePerStandardTool As NumericUpDown
+    Friend WithEvents NudSettingTimePerStandardTool As NumericUpDown
     Friend WithEvents LblSettingTimePerStandardTool As Label
-    Friend WithEvents NudPricePerSpecialTool As NumericUpDown
+    Friend WithEvents NudSettingTimePerSpecialTool As NumericUpDown
     Friend WithEvents LblSettingTimePerSpecialTool As Label
     Friend WithEvents TabLayout As TabControl
     Friend WithEvents TpgContainerDetails As TabPage

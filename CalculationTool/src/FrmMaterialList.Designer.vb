@@ -29,8 +29,8 @@ Partial Class FrmMaterialList
         Me.SpcLayout = New System.Windows.Forms.SplitContainer()
         Me.BtnDeleteMaterial = New System.Windows.Forms.Button()
         Me.BtnAddMaterial = New System.Windows.Forms.Button()
-        Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ColName = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ColDensity = New System.Windows.Forms.DataGridViewTextBoxColumn()
         CType(Me.DgvMaterials, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BsMaterials, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SpcLayout, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -48,7 +48,7 @@ Partial Class FrmMaterialList
         Me.DgvMaterials.AutoGenerateColumns = False
         Me.DgvMaterials.BackgroundColor = System.Drawing.Color.White
         Me.DgvMaterials.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DgvMaterials.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2})
+        Me.DgvMaterials.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ColName, Me.ColDensity})
         Me.DgvMaterials.DataSource = Me.BsMaterials
         Me.DgvMaterials.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DgvMaterials.Location = New System.Drawing.Point(0, 0)
@@ -107,23 +107,23 @@ Partial Class FrmMaterialList
         Me.BtnAddMaterial.Text = "+"
         Me.BtnAddMaterial.UseVisualStyleBackColor = True
         '
-        'DataGridViewTextBoxColumn1
+        'ColName
         '
-        Me.DataGridViewTextBoxColumn1.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
-        Me.DataGridViewTextBoxColumn1.DataPropertyName = "Name"
-        Me.DataGridViewTextBoxColumn1.HeaderText = "Name"
-        Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
-        Me.DataGridViewTextBoxColumn1.ReadOnly = True
+        Me.ColName.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+        Me.ColName.DataPropertyName = "Name"
+        Me.ColName.HeaderText = "Name"
+        Me.ColName.Name = "ColName"
+        Me.ColName.ReadOnly = True
         '
-        'DataGridViewTextBoxColumn2
+        'ColDensity
         '
-        Me.DataGridViewTextBoxColumn2.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.AllCells
-        Me.DataGridViewTextBoxColumn2.DataPropertyName = "Density"
+        Me.ColDensity.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.AllCells
+        Me.ColDensity.DataPropertyName = "Density"
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
-        Me.DataGridViewTextBoxColumn2.DefaultCellStyle = DataGridViewCellStyle1
-        Me.DataGridViewTextBoxColumn2.HeaderText = "Dichte [g/cm³]"
-        Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
-        Me.DataGridViewTextBoxColumn2.ReadOnly = True
+        Me.ColDensity.DefaultCellStyle = DataGridViewCellStyle1
+        Me.ColDensity.HeaderText = "Dichte [g/cm³]"
+        Me.ColDensity.Name = "ColDensity"
+        Me.ColDensity.ReadOnly = True
         '
         'FrmMaterialList
         '
@@ -148,6 +148,6 @@ Partial Class FrmMaterialList
     Friend WithEvents SpcLayout As SplitContainer
     Friend WithEvents BtnDeleteMaterial As Button
     Friend WithEvents BtnAddMaterial As Button
-    Friend WithEvents DataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
-    Friend WithEvents DataGridViewTextBoxColumn2 As DataGridViewTextBoxColumn
+    Friend WithEvents ColName As DataGridViewTextBoxColumn
+    Friend WithEvents ColDensity As DataGridViewTextBoxColumn
 End Class
