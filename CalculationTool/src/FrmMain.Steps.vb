@@ -109,8 +109,7 @@ Partial Public Class FrmMain
         ' Nothing comes back when the dialog was closed or had no tool left to offer.
         If SelectedFixationTool.NotExists Then Return
 
-        Dim selectedTool = New FixationToolInConfiguration(SelectedFixationTool, 0, 0)
-        BsFixationToolsInCurrentConfiguration.Add(selectedTool)
+        BsFixationToolsInCurrentConfiguration.Add(New FixationToolInConfiguration(SelectedFixationTool, 0, 0))
     End Sub
 
     Private Sub PossiblyResetSettings()

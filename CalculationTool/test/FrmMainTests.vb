@@ -2,8 +2,8 @@ Imports System.Reflection
 Imports CalculationTool
 
 ''' <summary>
-''' One test for each job of the main window, driven through its controls as a user would,
-''' followed by the rules and error paths those jobs rest on.
+''' One test for each task of the main window, driven through its controls as a user would,
+''' followed by the rules and error paths those tasks rest on.
 ''' </summary>
 Public Class FrmMainTests
 
