@@ -61,6 +61,9 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub Rbtn_CheckedChanged(sender As Object, e As EventArgs) Handles RbtnUseOwnDeliveryService.CheckedChanged, RbtnUseForeignDeliveryService.CheckedChanged
+        ' Only the button that becomes checked copies the pair: a refresh for another configuration
+        ' changes one button before the other.
+        If Not DirectCast(sender, RadioButton).Checked Then Return
         ToggleDeliveryService()
     End Sub
 

@@ -135,6 +135,16 @@ Public Class FrmMainTests
             Window.NudProgrammingTimeInMinutes.Value = 60
             Assert.Equal(72.ToString("C2"), Window.TxtSettingPrice.Text)
             Assert.Equal(18.ToString("C2"), Window.TxtPricePerItem.Text)
+
+            ' Selecting a configuration keeps its delivery choice, after one with the other choice.
+            ShowPage(Window.TpgConfigurationList)
+            Window.BtnAddConfiguration.PerformClick()
+            Window.DgvConfigurations.CurrentCell = Window.DgvConfigurations.Rows(1).Cells(0)
+            Assert.True(CurrentConfiguration(Window).UseOwnDeliveryService)
+            Window.DgvConfigurations.CurrentCell = Window.DgvConfigurations.Rows(0).Cells(0)
+            Assert.True(CurrentConfiguration(Window).UseForeignDeliveryService)
+            Assert.False(CurrentConfiguration(Window).UseOwnDeliveryService)
+            Assert.Equal(84.ToString("C2"), Window.TxtTotalPrice.Text)
         End Using
     End Sub
 
